@@ -9,6 +9,11 @@ Public Class Adjective
     Private elm(1) As String
 
     ''' <summary>
+    ''' The index of the shown adjective's row in the form's list.
+    ''' </summary>
+    Public Property myID As Integer
+
+    ''' <summary>
     ''' This is the default indexer over vari, so only indexes 0 and 1 exist; any other index throws
     ''' IndexOutOfRangeException. vari(0) is the tens digit and vari(1) the units digit of the code
     ''' that myres switches on.

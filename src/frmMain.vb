@@ -78,8 +78,8 @@ Public Class frmMain
         AddHandler Me.btnExit.MouseEnter, AddressOf MouseHoverColorOn
         AddHandler Me.btnExit.MouseLeave, AddressOf MouseHoverColorOff
 
-        ' The password dialog appears only when the stored setting differs from this literal.
-        If My.Settings.QUALARAPassword <> "YOUR_PASSWORD" Then
+        ' The password dialog appears only until frmPassword has saved the author's password.
+        If My.Settings.QUALARAPassword <> "Caesar" Then
             Dim fPassword As New frmPassword
             ' The start menu is disabled before the modal dialog so it cannot be used while the
             ' dialog is open.

@@ -127,6 +127,7 @@ Partial Public Class frmNounAdjective
         Dim res(2, 35) As String
 
         adj = New Adjective
+        adj.myID = cboAdjectiveList.SelectedIndex
         adj(0) = variNo
         adj(1) = subvariNo
         adj.Adjective_elm(0) = w1
