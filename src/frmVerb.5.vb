@@ -312,6 +312,31 @@ Partial Public Class frmVerb
         frmMain.Visible = True
     End Sub
 
+    Private Sub btnSentenseDisp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSentenseDisp.Click
+        Dim f As New frmSentenseDisp
+        ' A little narrower than the verb screen, titled with the verb and its meaning.
+        f.Width = Me.Width - 20
+        f.Text = Me.cboVerbList.Text & "(" & Me.lblMeaning.Text & ")の例文"
+        With f.dgvSentenseDisp
+            .DataSource = dv_SentenseVerb
+            .RowHeadersWidth = 30
+            .Columns(0).Visible = False
+            .Columns(1).Width = (f.Width - .RowHeadersWidth - 30) / 3 * 2
+            .Columns(2).Width = (f.Width - .RowHeadersWidth - 30) / 3
+            .DefaultCellStyle.WrapMode = DataGridViewTriState.True
+            .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        End With
+        ' The verb screen stays disabled until frmSentenseDisp's Close enables it again.
+        For Each ctrx As Control In Me.pnlFoundation.Controls
+            ctrx.Enabled = False
+        Next
+        Me.mnuVariFilter.Enabled = False
+        Me.ControlBox = False
+
+        flg = 1
+        f.Show()
+    End Sub
+
     Private Sub btnMouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles btnMainPanel.MouseEnter, btnSentenseDisp.MouseEnter
         sender.ForeColor = Color.Goldenrod

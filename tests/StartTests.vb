@@ -21,6 +21,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub StartFillsTheSixTablesFromTheShippedData()
+        StartMain()
+        Dim counts = {"d_Verb", "d_Noun", "d_Adjective", "d_SentenseVerb", "d_SentenseAdjective", "d_SentenseNoun"}.Select(Function(t) ds.Tables(t).Rows.Count)
+        Assert.Equal({13, 5, 3, 4, 3, 4}, counts)
+        Assert.Equal("amō", ds.Tables("d_Verb").Rows(0)("Word1"))
+        ' The joins give each word's ID with its sentences, sorted by ID and then sentence.
+        Dim adjective = ds.Tables("d_SentenseAdjective").Rows(1)
+        Assert.Equal({"2", "Fēlīx quī potuit rērum cognōscere causās.", "物事の原因を知ることのできた者は幸いである。"},
+                     adjective.ItemArray.Select(Function(o) o.ToString()))
+    End Sub
+
+    <Fact>
     Public Sub AuthorsPasswordIsSavedAndSkipsTheDialogAfterwards()
         Dim settings = QUALARA.My.MySettings.Default
         Dim saved = settings.QUALARAPassword
