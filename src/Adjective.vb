@@ -116,7 +116,7 @@ Public Class Adjective
                     ' For this code the comparative is built from the genitive, not the
                     ' nominative: "fēlīcis" → "fēlīc" + "ior" → "fēlīcior".
                     strAdjective(1, i) = AdjectiveComp(i, elm(1))
-                    strAdjective(2, i) = AdjectiveSaijo1(i, elm(0))
+                    strAdjective(2, i) = AdjectiveSaijo1(i, elm(1))
                 Next i
                 strAdjective(3, 0) = "第３変化形容詞" & Space(5) & "fēlīx, fēlīcis 型"
             ' For code 40 the comparative and superlative come from fixed stems, and elm is read
@@ -134,7 +134,7 @@ Public Class Adjective
                     ' As with code 32, the comparative uses the genitive stem: "dīvitis" →
                     ' "dīvitior".
                     strAdjective(1, i) = AdjectiveComp(i, elm(1))
-                    strAdjective(2, i) = AdjectiveSaijo1(i, elm(0))
+                    strAdjective(2, i) = AdjectiveSaijo1(i, elm(1))
                 Next i
                 strAdjective(3, 0) = "不規則変化形容詞 "
             Case 42

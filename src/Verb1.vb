@@ -76,7 +76,7 @@ Public Class Verb1
         res(6) = miss1
         res(7) = miss1 & "te"
         '*******************YERBİLEŞMİŞ*********************
-        res(8) = miss1 & "to"
+        res(8) = miss1 & "tō"
         res(9) = miss1 & "tō"
         res(10) = miss1 & "tōte"
         res(11) = miss2 & "ntō"

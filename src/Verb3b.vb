@@ -53,7 +53,7 @@ Public Class Verb3b
         res(0) = Me(2)              '        IINFINITIVE PRAESES
         res(1) = s8 + "isse"
         res(2) = s4aFUT + " esse"
-        res(3) = s2
+        res(3) = Left(s2, Len(s2) - 1) + "ī"
         'perfect passive
         res(4) = s4a + " esse"
         res(5) = Me(4) + " īrī"

@@ -170,7 +170,7 @@ Public Class Verb4
 
         ' PLUSQUAMPERFECT INDICATIVE
         res(78) = s8 + "issem"
-        res(79) = s2 + "essem"
+        res(79) = s2 + "issem"
         res(80) = s8 + "issēs"
         res(81) = ""
         res(82) = s8 + "isset"

@@ -1413,7 +1413,7 @@ Public Class Verb5
                 'FUT
                 res(48) = "mālō"
 
-                res(49) = "māvis"
+                res(49) = "māvīs"
                 res(50) = "māvult"
                 res(51) = "mālumus"
                 res(52) = "māvultis"
@@ -1910,7 +1910,7 @@ Public Class Verb5
 
                 res(0) = "fierī"
                 res(1) = "factus esse"
-                res(2) = "factus īrī"
+                res(2) = "factum īrī"
                 res(3) = ""
                 res(4) = ""
                 res(5) = ""
@@ -1974,7 +1974,7 @@ Public Class Verb5
 
                 'future
                 res(48) = "fiō"
-                res(49) = "fis"
+                res(49) = "fīs"
                 res(50) = "fit"
                 res(51) = "[fīmus]"
                 res(52) = "[fītis]"
@@ -2004,13 +2004,13 @@ Public Class Verb5
                 res(70) = "factus erat"
                 res(71) = ""
 
-                res(72) = "factus erāmus"
+                res(72) = "factī erāmus"
                 res(73) = ""
 
-                res(74) = "factus erātis"
+                res(74) = "factī erātis"
                 res(75) = ""
 
-                res(76) = "factus erant"
+                res(76) = "factī erant"
                 res(77) = ""
 
 
@@ -2041,10 +2041,10 @@ Public Class Verb5
                 res(94) = "factus est"
                 res(95) = ""
 
-                res(96) = "facttī  sumus"
+                res(96) = "factī sumus"
                 res(97) = ""
 
-                res(98) = "factīestis"
+                res(98) = "factī estis"
                 res(99) = ""
 
                 res(100) = "factī sunt"
@@ -2054,7 +2054,7 @@ Public Class Verb5
                 res(102) = "factus sim"
                 res(103) = ""
 
-                res(104) = "factus sis"
+                res(104) = "factus sīs"
                 res(105) = ""
 
                 res(106) = "factus sit"
@@ -2079,13 +2079,13 @@ Public Class Verb5
                 res(118) = "factus erit"
                 res(119) = ""
 
-                res(120) = "factus erimus"
+                res(120) = "factī erimus"
                 res(121) = ""
 
-                res(122) = "factus eritis"
+                res(122) = "factī eritis"
                 res(123) = ""
 
-                res(124) = "factus erunt"
+                res(124) = "factī erunt"
                 res(125) = ""
 
                 For i = 126 To 250

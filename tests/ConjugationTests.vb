@@ -48,4 +48,21 @@ Public Class ConjugationTests
         ' A code with no case leaves the whole table empty.
         Assert.Null(Decline(2, 0, "altus", "")(3, 0))
     End Sub
+
+    <Fact>
+    Public Sub FormsFollowTheirParallels()
+        Assert.Equal("laudātō", Conjugate(New Verb1, 0, "laudō", "laudāre", "laudāvī", "laudātum")(8))
+        Assert.Equal("audiissem", Conjugate(New Verb4, 0, "audiō", "audīre", "audīvī", "audītum")(79))
+        Assert.Equal("capī", Conjugate(New Verb3b, 0, "capiō", "capere", "cēpī", "captum")(3))
+        Assert.Equal("fēlīcissimus", Decline(3, 2, "fēlīx", "fēlīcis")(2, 0))
+        Assert.Equal("dīvitissimus", Decline(4, 1, "dīves", "dīvitis")(2, 0))
+        Assert.Equal("māvīs", Conjugate(New Verb5, 0, "mālō", "mālle", "māluī", "-")(49))
+        Dim fio = Conjugate(New Verb5, 0, "fiō", "fierī", "factus sum", "-")
+        Assert.Equal({"fīs", "factī sumus", "factī estis", "factus sīs", "factī erāmus", "factī erunt", "factum īrī"},
+                     {fio(49), fio(96), fio(98), fio(104), fio(72), fio(124), fio(2)})
+        Dim nequeo = Conjugate(New Verb6, 0, "nequeō", "nequīre", "nequīvī", "nequitum")
+        Assert.Equal({"nōn quīs", "nōn queat"}, {nequeo(49), nequeo(56)})
+        Dim inquam = Conjugate(New Verb6, 0, "inquam", "-", "-", "-")
+        Assert.Equal({"", "īnquitō"}, {inquam(7), inquam(8)})
+    End Sub
 End Class
