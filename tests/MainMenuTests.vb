@@ -1,5 +1,3 @@
-Imports System.Linq
-
 Public Class MainMenuTests
     <Fact>
     Public Sub VerbAndNounAdjectiveOpenTheirScreensAndMainPanelReturns()
@@ -21,10 +19,7 @@ Public Class MainMenuTests
 
     <Fact>
     Public Sub ExitEndsTheProgram()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-        ds = New DataSet
+        CloseAll()
         Dim onIdle As EventHandler =
             Sub(s, e)
                 Dim p = Application.OpenForms.OfType(Of frmPassword)().FirstOrDefault()

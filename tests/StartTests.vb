@@ -1,6 +1,3 @@
-Imports System.Diagnostics
-Imports System.Linq
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests

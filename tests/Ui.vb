@@ -1,5 +1,3 @@
-Imports System.Linq
-
 ''' <summary>
 ''' Drives the program's own forms as a user would, on the test's thread.
 ''' </summary>
@@ -9,10 +7,7 @@ Friend Module Ui
     ''' answered by answer, or else by typing the string it displays.
     ''' </summary>
     Function StartMain(Optional ByVal answer As Action(Of frmPassword) = Nothing) As frmMain
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-        ds = New DataSet
+        CloseAll()
         If answer Is Nothing Then answer = Sub(p) Enter(p, p.lblRandom.Text)
         Dim onIdle As EventHandler = Nothing
         onIdle = Sub(s, e)
@@ -28,6 +23,14 @@ Friend Module Ui
         Application.DoEvents()
         Return main
     End Function
+
+    ''' <summary>Closes what an earlier test left open and empties ds, as at a new start.</summary>
+    Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        ds = New DataSet
+    End Sub
 
     Sub Enter(ByVal p As frmPassword, ByVal text As String)
         p.txtInput.Text = text
@@ -45,6 +48,24 @@ Friend Module Ui
         Next
         Return found
     End Function
+
+    ''' <summary>
+    ''' Clicks each filter item of menu in turn: the list must hold only its words, the screen show
+    ''' the first of them, and the item be the only one checked; then release lists all again.
+    ''' </summary>
+    Sub AssertFilters(ByVal menu As ToolStripMenuItem, ByVal list As ComboBox, ByVal shown As Func(Of String),
+                      ByVal filters As Dictionary(Of ToolStripMenuItem, String()), ByVal release As ToolStripMenuItem, ByVal all As Integer)
+        Dim checkedItems = Function() menu.DropDownItems.OfType(Of ToolStripMenuItem)().Where(Function(m) m.Checked)
+        For Each entry In filters
+            entry.Key.PerformClick()
+            Assert.Equal(entry.Value, Items(list))
+            Assert.Equal(entry.Value(0), shown())
+            Assert.Equal({entry.Key}, checkedItems())
+        Next
+        release.PerformClick()
+        Assert.Equal(all, list.Items.Count)
+        Assert.Equal({release}, checkedItems())
+    End Sub
 
     Function Items(ByVal list As ComboBox) As String()
         Return list.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
