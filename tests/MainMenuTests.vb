@@ -20,17 +20,12 @@ Public Class MainMenuTests
     <Fact>
     Public Sub ExitEndsTheProgram()
         CloseAll()
-        Dim onIdle As EventHandler =
-            Sub(s, e)
-                Dim p = Application.OpenForms.OfType(Of frmPassword)().FirstOrDefault()
-                Dim main = QUALARA.My.MyProject.Forms.frmMain
-                If p IsNot Nothing AndAlso p.Visible Then
-                    Enter(p, p.lblRandom.Text)
-                ElseIf main.Visible AndAlso main.Enabled Then
-                    main.btnExit.PerformClick()
-                End If
-            End Sub
-        AddHandler Application.Idle, onIdle
+        Dim onIdle As EventHandler = Sub(s, e) QUALARA.My.MyProject.Forms.frmMain.btnExit.PerformClick()
+        ' Exit is clicked once the menu is open, from the idle after the password is entered.
+        AnswerPassword(Sub(p)
+                           Enter(p, p.lblRandom.Text)
+                           AddHandler Application.Idle, onIdle
+                       End Sub)
         Try
             QUALARA.My.MyApplication.Main(New String() {})
         Finally

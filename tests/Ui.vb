@@ -8,6 +8,19 @@ Friend Module Ui
     ''' </summary>
     Function StartMain(Optional ByVal answer As Action(Of frmPassword) = Nothing) As frmMain
         CloseAll()
+        Dim onIdle = AnswerPassword(answer)
+        Dim main = QUALARA.My.MyProject.Forms.frmMain
+        main.Show()
+        RemoveHandler Application.Idle, onIdle
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Answers the password dialog once it is open, by answer or else by typing the string it
+    ''' displays. The handler is returned so that the caller can remove it if no dialog came.
+    ''' </summary>
+    Function AnswerPassword(Optional ByVal answer As Action(Of frmPassword) = Nothing) As EventHandler
         If answer Is Nothing Then answer = Sub(p) Enter(p, p.lblRandom.Text)
         Dim onIdle As EventHandler = Nothing
         onIdle = Sub(s, e)
@@ -17,11 +30,7 @@ Friend Module Ui
                      answer(p)
                  End Sub
         AddHandler Application.Idle, onIdle
-        Dim main = QUALARA.My.MyProject.Forms.frmMain
-        main.Show()
-        RemoveHandler Application.Idle, onIdle
-        Application.DoEvents()
-        Return main
+        Return onIdle
     End Function
 
     ''' <summary>Closes what an earlier test left open and empties ds, as at a new start.</summary>
