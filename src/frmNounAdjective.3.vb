@@ -285,11 +285,11 @@ Partial Public Class frmNounAdjective
         sender.forecolor = Color.Black
     End Sub
 
-    Private Sub spcNounAdjective_Panel1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spcNounAdjective.MouseEnter
+    Private Sub spcNounAdjective_Panel1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spcNounAdjective.Panel1.MouseEnter
         cboNounList.Focus()
     End Sub
 
-    Private Sub spcNounAdjective_Panel2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spcNounAdjective.MouseEnter
+    Private Sub spcNounAdjective_Panel2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spcNounAdjective.Panel2.MouseEnter
         cboAdjectiveList.Focus()
     End Sub
 
