@@ -957,9 +957,24 @@ Public Class Verb5
                 res(114) = abl + "ierō"
                 res(115) = abl + "īverō"
 
+                res(116) = abl + "ieris"
+                res(117) = ""
+
+                res(118) = abl + "ierit"
+                res(119) = ""
+
+                res(120) = abl + "ierimus"
+                res(121) = ""
+
+                res(122) = abl + "ieritis"
+                res(123) = ""
+
+                res(124) = abl + "ierint"
+                res(125) = ""
+
                 'VOICE
                 'PASSIVE
-                For i = 116 To 250
+                For i = 126 To 250
                     res(i) = ""
                 Next
 

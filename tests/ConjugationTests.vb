@@ -60,6 +60,8 @@ Public Class ConjugationTests
         Dim fio = Conjugate(New Verb5, 0, "fiō", "fierī", "factus sum", "-")
         Assert.Equal({"fīs", "factī sumus", "factī estis", "factus sīs", "factī erāmus", "factī erunt", "factum īrī"},
                      {fio(49), fio(96), fio(98), fio(104), fio(72), fio(124), fio(2)})
+        Dim redeo = Conjugate(New Verb5, 0, "redeō", "redīre", "rediī", "reditum")
+        Assert.Equal({"redierō", "redieris", "redierint", ""}, {redeo(114), redeo(116), redeo(124), redeo(126)})
         Dim nequeo = Conjugate(New Verb6, 0, "nequeō", "nequīre", "nequīvī", "nequitum")
         Assert.Equal({"nōn quīs", "nōn queat"}, {nequeo(49), nequeo(56)})
         Dim inquam = Conjugate(New Verb6, 0, "inquam", "-", "-", "-")
