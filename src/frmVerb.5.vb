@@ -182,7 +182,8 @@ Partial Public Class frmVerb
         End Select
 
         For r2 As Integer = 1 To 6
-            If dr_Verb(r).Item(r2) Is Nothing Then dr_Verb(r).Item(r2) = ""
+            ' An empty database field reads as DBNull; an empty Deponent counts as 0, a normal verb.
+            If IsDBNull(dr_Verb(r).Item(r2)) Then dr_Verb(r).Item(r2) = IIf(r2 = 2, 0, "")
         Next
 
         DisplayAllWords(dr_Verb(r).Item(1), dr_Verb(r).Item(2), dr_Verb(r).Item(3), _

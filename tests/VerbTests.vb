@@ -40,6 +40,15 @@ Public Class VerbTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyDeponentFieldShowsAnOrdinaryVerb()
+        Dim screen = OpenVerbScreen()
+        ds.Tables("d_Verb").Select("Word1='laudō'")(0)("Deponent") = DBNull.Value
+        screen.cboVerbList.SelectedItem = "laudō"
+        Assert.Equal({"", "能・直・現・１人称・単"}, {screen.lblDep.Text, screen.lblWord1M.Text})
+        AssertTable(screen, ConjugationTests.Conjugate(New Verb1, 0, "laudō", "laudāre", "laudāvī", "laudātum"))
+    End Sub
+
+    <Fact>
     Public Sub FilterMenuListsOneClassAtATime()
         Dim screen = OpenVerbScreen()
         AssertFilters(screen.mnuVariFilter, screen.cboVerbList, Function() Tagged(screen.pnlFoundation, "lblWD")(48),
