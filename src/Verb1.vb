@@ -6,8 +6,8 @@ Public Class Verb1
     Inherits Verb
 
     ''' <summary>
-    ''' Returns forms at indices 0 to 250. Me(4) can be overwritten along the way, and Verb_dep
-    ''' blanking runs last, after every slot is built.
+    ''' Returns forms at indices 0 to 250. Me(4) is only read, so a second call gives the same
+    ''' table, and Verb_dep blanking runs last, after every slot is built.
     ''' </summary>
     Public Overrides Function myres() As String()
         ' VB array bounds are inclusive, so this holds 251 entries. Every index from 0 to 250 is
@@ -15,6 +15,7 @@ Public Class Verb1
         Dim res(250) As String
         Dim vgenimsc As Boolean
         Dim miss1, miss2, miss3, miss4, miss5, ir1, ir2, ir3, ir4, ir5 As String
+        Dim sup4 As String = Me(4)
 
         ' The Length check must come first because Substring(0, 1) on an empty Me(4) throws, and
         ' AndAlso skips it. An empty Me(4) therefore gives vgenimsc = True.
@@ -57,9 +58,9 @@ Public Class Verb1
                 ' "laudātūrus".
                 ir4 = Me(4).Substring(0, Me(4).Length - 2)
             Else
-                ' A Me(4) that starts with "-" is replaced here, before res(5) reads it, so res(5)
+                ' A Me(4) that starts with "-" is replaced in sup4, which res(5) reads, so res(5)
                 ' is built from miss1 & "tum" and never from the "-" value.
-                Me(4) = miss1 & "tum"
+                sup4 = miss1 & "tum"
                 ir4 = miss1 & "t"
             End If
             ir5 = ir4 & "ūrus"
@@ -71,7 +72,7 @@ Public Class Verb1
         res(2) = ir5 & " esse"
         res(3) = miss1 & "rī"
         res(4) = ir3 & " esse"
-        res(5) = Me(4) & " īrī"
+        res(5) = sup4 & " īrī"
         '*******************İMPERATİV**********************
         res(6) = miss1
         res(7) = miss1 & "te"

@@ -10,6 +10,7 @@ Public Class Verb2
         Dim vgenimsc As Boolean
         Dim miss1, miss2, miss3, miss4, ir1, ir2, ir3, ir4 As String
         Dim kok5 As String
+        Dim sup4 As String = Me(4)
 
         ' The Length check must precede Substring(0, 1), which throws on an empty Me(4). An empty
         ' Me(4) counts as vgenimsc = True.
@@ -53,9 +54,9 @@ Public Class Verb2
                 ' "monitūrus".
                 kok5 = Left(Me(4), Len(Me(4)) - 2)
             Else
-                ' A Me(4) that starts with "-" is replaced before res(5) reads it, so res(5) uses
-                ' miss1 & "tum".
-                Me(4) = miss1 & "tum"
+                ' A Me(4) that starts with "-" is replaced in sup4, which res(5) reads, so res(5)
+                ' uses miss1 & "tum".
+                sup4 = miss1 & "tum"
                 kok5 = miss1 & "t"
             End If
             ir4 = kok5 & "ūrus"
@@ -68,7 +69,7 @@ Public Class Verb2
         res(2) = ir4 & " esse"
         res(3) = miss1 & "rī"
         res(4) = ir3 & " esse"
-        res(5) = Me(4) & " īrī"
+        res(5) = sup4 & " īrī"
 
         '*******************İMPERATİV**********************
         res(6) = miss1
