@@ -13,16 +13,16 @@ Public Class Verb1
         ' VB array bounds are inclusive, so this holds 251 entries. Every index from 0 to 250 is
         ' assigned below, and a slot with no form holds "" rather than Nothing.
         Dim res(250) As String
-        Dim vgenimsc As Boolean
+        Dim hasSupine As Boolean
         Dim miss1, miss2, miss3, miss4, miss5, ir1, ir2, ir3, ir4, ir5 As String
         Dim sup4 As String = Me(4)
 
         ' The Length check must come first because Substring(0, 1) on an empty Me(4) throws, and
-        ' AndAlso skips it. An empty Me(4) therefore gives vgenimsc = True.
+        ' AndAlso skips it. An empty Me(4) therefore gives hasSupine = True.
         If Me(4).Length > 0 AndAlso Me(4).Substring(0, 1) = "-" Then
-            vgenimsc = False
+            hasSupine = False
         Else
-            vgenimsc = True
+            hasSupine = True
         End If
 
         ' A Me(4) of two characters or fewer, including empty or a lone "-", takes this branch.
@@ -53,7 +53,7 @@ Public Class Verb1
             ir1 = Me(3).Substring(0, Me(3).Length - 1)
             ir2 = Me(3).Substring(0, Me(3).Length - 2)
             ir3 = miss1 & "tus"
-            If vgenimsc Then
+            If hasSupine Then
                 ' Dropping two letters from Me(4) = "laudātum" gives ir4 "laudāt", so ir5 =
                 ' "laudātūrus".
                 ir4 = Me(4).Substring(0, Me(4).Length - 2)
@@ -100,9 +100,9 @@ Public Class Verb1
         res(25) = ir4 & "ūra"
         res(26) = ir4 & "ūrum"
 
-        ' Without vgenimsc, slots 27 and 28 get the "------" placeholder rather than an empty
+        ' Without hasSupine, slots 27 and 28 get the "------" placeholder rather than an empty
         ' string.
-        If vgenimsc Then
+        If hasSupine Then
             res(27) = ir4 & "um"
             res(28) = ir4 & "ū"
         Else

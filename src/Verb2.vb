@@ -7,17 +7,17 @@ Public Class Verb2
 
     Public Overrides Function myres() As String()
         Dim res(250) As String
-        Dim vgenimsc As Boolean
+        Dim hasSupine As Boolean
         Dim miss1, miss2, miss3, miss4, ir1, ir2, ir3, ir4 As String
         Dim kok5 As String
         Dim sup4 As String = Me(4)
 
         ' The Length check must precede Substring(0, 1), which throws on an empty Me(4). An empty
-        ' Me(4) counts as vgenimsc = True.
+        ' Me(4) counts as hasSupine = True.
         If Me(4).Length > 0 AndAlso Me(4).Substring(0, 1) = "-" Then
-            vgenimsc = False
+            hasSupine = False
         Else
-            vgenimsc = True
+            hasSupine = True
         End If
 
         ' This is the same short-Me(4) test as Verb1. This branch needs Me(2) of at least 4
@@ -49,7 +49,7 @@ Public Class Verb2
             ' needs at least one character.
             ir3 = Left(miss1, Len(miss1) - 1) & "itus"
 
-            If vgenimsc Then
+            If hasSupine Then
                 ' Dropping two letters from Me(4) = "monitum" gives kok5 "monit", so res(24) =
                 ' "monitūrus".
                 kok5 = Left(Me(4), Len(Me(4)) - 2)
@@ -101,9 +101,9 @@ Public Class Verb2
         res(24) = kok5 & "ūrus"
         res(25) = kok5 & "ūra"
         res(26) = kok5 & "ūrum"
-        ' Without vgenimsc, slots 27 and 28 get the "------" placeholder rather than an empty
+        ' Without hasSupine, slots 27 and 28 get the "------" placeholder rather than an empty
         ' string.
-        If vgenimsc Then
+        If hasSupine Then
             res(27) = kok5 & "um"
             res(28) = kok5 & "ū"
         Else

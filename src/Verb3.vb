@@ -5,10 +5,10 @@
 Public Class Verb3
     Inherits QUALARA.Verb
     Public Overrides Function myres() As String()
-        Dim retval(250) As String, act As Boolean
+        Dim retval(250) As String, hasSupine As Boolean
         ' mystring(4) must not be Nothing because its Length is read here. A fourth part starting
-        ' with "-" clears act, which puts "------" in slots 27 and 28.
-        If mystring(4).Length > 0 AndAlso mystring(4).Substring(0, 1) = "-" Then act = False Else act = True
+        ' with "-" clears hasSupine, which puts "------" in slots 27 and 28.
+        If mystring(4).Length > 0 AndAlso mystring(4).Substring(0, 1) = "-" Then hasSupine = False Else hasSupine = True
         Dim stem, stemU, stemI, stemE, perringo, perrexi, sup, supin, supinr, supinu As String
         'sum exception §174
         'fut victoria 'veniet' pg 446
@@ -76,8 +76,8 @@ Public Class Verb3
         retval(25) = supinr & "ūra" 'supine
         retval(26) = supinr & "ūrum" 'supine
         ' The fourth part cannot supply these two forms when it begins with "-".
-        If act Then retval(27) = supinr & "um" Else retval(27) = "------"
-        If act Then retval(28) = supinr & "ū" Else retval(28) = "------" 'supine
+        If hasSupine Then retval(27) = supinr & "um" Else retval(27) = "------"
+        If hasSupine Then retval(28) = supinr & "ū" Else retval(28) = "------" 'supine
         'gerund
         retval(29) = stem & "ndus"
         retval(30) = stem & "nda"

@@ -9,13 +9,13 @@ Public Class Verb3b
     Public Overrides Function myres() As String()
         ' Upper bound 250 gives 251 slots, numbered 0 to 250.
         Dim res(250) As String
-        Dim yn As Boolean
+        Dim hasSupine As Boolean
         ' AndAlso keeps Substring from running on an empty Me(4), where it would throw. A leading
         ' "-" switches off the two forms in slots 27 and 28.
         If Me(4).Length > 0 AndAlso Me(4).Substring(0, 1) = "-" Then
-            yn = False
+            hasSupine = False
         Else ' there was no long vowel in the perfect infinitive active!
-            yn = True
+            hasSupine = True
         End If
         Dim s1, s2, s3, s5, s7, s8, s9, so4a, s4aFUT, s4a As String
         ' The stems depend only on the length of Me(4). Two characters or fewer, including empty,
@@ -92,8 +92,8 @@ Public Class Verb3b
         res(24) = so4a + "ūrus"
         res(25) = so4a + "ūra"
         res(26) = so4a + "ūrum"
-        ' yn is False only when Me(4) starts with "-", and then both slots get a dash placeholder.
-        If yn Then
+        ' hasSupine is False only when Me(4) starts with "-", and then both slots get a dash placeholder.
+        If hasSupine Then
             res(27) = so4a + "um"
             res(28) = so4a + "ū"
         Else
