@@ -11,7 +11,7 @@ Public Class frmMain
         Dim Conn As New OleDb.OleDbConnection 'Create new connection        
         Dim strPath As String                'Read the path of the application.
 
-        strPath = Application.StartupPath.ToString
+        strPath = Application.StartupPath
         Conn.ConnectionString = "Provider=Microsoft.Jet.OleDB.4.0;" 'Connect by this provider because Access 2003.
         Conn.ConnectionString += "Data Source=" & strPath & "\Latin2.mdb;"
         Conn.ConnectionString += "Jet OLEDB:Database Password=YOUR_PASSWORD;"    'Connection database and password
@@ -89,18 +89,14 @@ Public Class frmMain
     End Sub
 
     Private Sub btnVerb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVerb.Click
-        Dim newVerb As New frmVerb        'Create a form of Verb
-        fVerb = New frmVerb
-        fVerb = newVerb
-        newVerb.Show()    'Show the form of Verb
+        fVerb = New frmVerb        'Create a form of Verb
+        fVerb.Show()    'Show the form of Verb
         Me.Hide()    'Hide the form of Main
     End Sub
 
     Private Sub btnNounAdjative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNounAdjective.Click
-        Dim newNounAdjective As New frmNounAdjective
         fNounAdjective = New frmNounAdjective
-        fNounAdjective = newNounAdjective
-        newNounAdjective.Show()
+        fNounAdjective.Show()
         Me.Hide()
     End Sub
 

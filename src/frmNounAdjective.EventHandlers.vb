@@ -124,7 +124,7 @@ Partial Public Class frmNounAdjective
     Private Sub DisplayAdjectiveAll(ByVal variNo As Integer, ByVal subvariNo As Integer, ByVal w1 As String, ByVal w2 As String)
         Dim r, c As Integer
         Dim saID As String
-        Dim res(2, 35) As String
+        Dim res(,) As String
 
         adj = New Adjective
         adj.myID = cboAdjectiveList.SelectedIndex

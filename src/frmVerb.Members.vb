@@ -1,6 +1,3 @@
-Imports System.Data.OleDb
-
-
 Partial Public Class frmVerb
     Inherits System.Windows.Forms.Form
 
