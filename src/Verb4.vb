@@ -96,7 +96,8 @@ Public Class Verb4
         res(24) = so4a + "ūrus"
         res(25) = so4a + "ūra"
         res(26) = so4a + "ūrum"
-        ' hasSupine is False only when Me(4) starts with "-", and then both slots get a dash placeholder.
+        ' hasSupine is False only when Me(4) starts with "-", and then both slots get a dash
+        ' placeholder.
         If hasSupine Then
             res(27) = so4a + "um"
             res(28) = so4a + "ū"
